@@ -1,0 +1,7 @@
+''' <summary>
+''' Hex is the zero value, so an unassigned TextEncoding means Hex.
+''' </summary>
+Public Enum TextEncoding
+	Hex
+	Base32
+End Enum
